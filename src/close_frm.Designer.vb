@@ -29,6 +29,7 @@ Partial Class close_frm
         Me.tittle = New System.Windows.Forms.PictureBox()
         Me.lbl_username = New System.Windows.Forms.Label()
         Me.lgtxt = New Windows8Lock.loginText()
+        Me.Label1 = New System.Windows.Forms.Label()
         Me.Panel1.SuspendLayout()
         CType(Me.tittle, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -45,6 +46,7 @@ Partial Class close_frm
         Me.Panel1.Controls.Add(Me.tittle)
         Me.Panel1.Controls.Add(Me.lbl_username)
         Me.Panel1.Controls.Add(Me.lgtxt)
+        Me.Panel1.Controls.Add(Me.Label1)
         Me.Panel1.Location = New System.Drawing.Point(99, 36)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(633, 164)
@@ -94,6 +96,18 @@ Partial Class close_frm
         Me.lgtxt.Size = New System.Drawing.Size(305, 32)
         Me.lgtxt.TabIndex = 11
         '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Segoe UI", 12.0!)
+        Me.Label1.ForeColor = System.Drawing.Color.White
+        Me.Label1.Location = New System.Drawing.Point(246, 120)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(213, 21)
+        Me.Label1.TabIndex = 16
+        Me.Label1.Text = "Password incorrect. Try again"
+        Me.Label1.Visible = False
+        '
         'close_frm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -119,4 +133,5 @@ Partial Class close_frm
     Friend WithEvents tittle As System.Windows.Forms.PictureBox
     Friend WithEvents btn_cancel As System.Windows.Forms.Button
     Friend WithEvents lbl_username As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
 End Class

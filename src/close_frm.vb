@@ -1,5 +1,6 @@
 Public Class close_frm
     Public Sub wrong()
+        Label1.Visible = True
     End Sub
     Private Sub close_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Set rectangle label position

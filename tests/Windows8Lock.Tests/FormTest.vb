@@ -46,8 +46,8 @@ Public MustInherit Class FormTest
                                 Catch ex As Exception
                                     failure = ex
                                 Finally
-                                    For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        f.Dispose()
+                                    For Each field In Forms.GetType().GetFields()
+                                        TryCast(field.GetValue(Forms), Form)?.Dispose()
                                     Next
                                 End Try
                             End Sub)
@@ -57,9 +57,9 @@ Public MustInherit Class FormTest
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Pumps messages, so timers tick, until done is true or five seconds pass.</summary>
-    Protected Shared Function Pump(done As Func(Of Boolean)) As Boolean
-        Dim stopAt = DateTime.Now.AddSeconds(5)
+    ''' <summary>Pumps messages, so timers tick, until done is true or the seconds pass.</summary>
+    Protected Shared Function Pump(done As Func(Of Boolean), Optional seconds As Double = 5) As Boolean
+        Dim stopAt = DateTime.Now.AddSeconds(seconds)
         While Not done() AndAlso DateTime.Now < stopAt
             Application.DoEvents()
             Thread.Sleep(5)
