@@ -25,4 +25,15 @@ Public Class CloseTests
                        Assert.True(Pump(Function() lock.IsDisposed))
                    End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TesterSizesItsMenuAndItsBackArrowClosesIt()
+        OnUiThread(Sub()
+                       Dim tester = Forms.tester
+                       tester.Show()
+                       Assert.Equal(CInt(Screen.PrimaryScreen.Bounds.Width / 2 - 83), tester.Panel1.Width)
+                       Raise(tester.PictureBox1, "OnClick", EventArgs.Empty)
+                       Assert.True(tester.IsDisposed)
+                   End Sub)
+    End Sub
 End Class

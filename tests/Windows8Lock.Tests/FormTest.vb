@@ -68,9 +68,28 @@ Public MustInherit Class FormTest
     End Function
 
     ''' <summary>Raises a control's event the way a user's input does, e.g. Raise(box, "OnClick", EventArgs.Empty).</summary>
-    Protected Shared Sub Raise(target As Control, method As String, e As EventArgs)
+    Protected Shared Sub Raise(target As Object, method As String, e As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
     End Sub
+
+    Protected Shared ReadOnly Property Press As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
+
+    ''' <summary>Tells pictures apart by colour: each placeholder image has its own.</summary>
+    Protected Shared Function ColourOf(picture As Image) As Color
+        Return CType(picture, Bitmap).GetPixel(0, 0)
+    End Function
+
+    ''' <summary>Writes a PNG file of one colour and gives its path.</summary>
+    Protected Shared Function TempPicture(colour As Color) As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        Using picture As New Bitmap(4, 4)
+            Using g = Graphics.FromImage(picture)
+                g.Clear(colour)
+            End Using
+            picture.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        Return file
+    End Function
 
     ''' <summary>Shows the lock screen as the program starts it and waits for its fade-in to end.</summary>
     Protected Shared Function StartLockScreen() As SuperWinLock
