@@ -207,7 +207,6 @@ Partial Class SuperWinLock
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CtrllToolStripMenuItem, Me.Altf4ToolStripMenuItem, Me.EnterToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(907, 24)
@@ -235,6 +234,8 @@ Partial Class SuperWinLock
         Me.EnterToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Space), System.Windows.Forms.Keys)
         Me.EnterToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
         Me.EnterToolStripMenuItem.Text = "enter"
+        ' Added once their shortcut keys are set: Mono registers a shortcut only then.
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CtrllToolStripMenuItem, Me.Altf4ToolStripMenuItem, Me.EnterToolStripMenuItem})
         '
         'timer_opacity
         '

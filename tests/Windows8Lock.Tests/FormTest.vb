@@ -72,6 +72,13 @@ Public MustInherit Class FormTest
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
     End Sub
 
+    ''' <summary>Presses a shortcut on a form, as its message loop hands the key on.</summary>
+    Protected Shared Sub PressKeys(target As Form, keys As Keys)
+        Dim key = Message.Create(target.Handle, &H100, New IntPtr(keys And Keys.KeyCode), IntPtr.Zero)
+        Dim processCmdKey = GetType(Form).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Assert.True(CBool(processCmdKey.Invoke(target, {key, keys})))
+    End Sub
+
     Protected Shared ReadOnly Property Press As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
 
     ''' <summary>Tells pictures apart by colour: each placeholder image has its own.</summary>

@@ -114,7 +114,7 @@ Public Class LockScreenTests
                        Assert.True(Pump(Function() Not lock.UP.Enabled))
                        Dim settingsWindow = Forms.Settings
                        Dim login = Forms.logIn
-                       lock.CtrllToolStripMenuItem.PerformClick()
+                       PressKeys(lock, Keys.Control Or Keys.L)
                        Assert.True(Pump(Function() Not lock.timer_opacity.Enabled))
                        Assert.Equal(Point.Empty, lock.Location)
                        Assert.Equal(1.0, lock.Opacity)

@@ -6,7 +6,7 @@ Public Class SignInTests
         OnUiThread(Sub()
                        Settings.password = "secret"
                        Dim lock = StartLockScreen()
-                       lock.EnterToolStripMenuItem.PerformClick()
+                       PressKeys(lock, Keys.Control Or Keys.Space)
                        Assert.True(Pump(Function() Not lock.UP.Enabled))
                        Dim login = Forms.logIn
                        Assert.True(login.Visible)
@@ -56,7 +56,7 @@ Public Class SignInTests
     Public Sub BackArrowBringsTheLockScreenBack()
         OnUiThread(Sub()
                        Dim lock = StartLockScreen()
-                       lock.EnterToolStripMenuItem.PerformClick()
+                       PressKeys(lock, Keys.Control Or Keys.Space)
                        Assert.True(Pump(Function() Not lock.UP.Enabled))
                        Dim login = Forms.logIn
                        Raise(login.img_back, "OnClick", EventArgs.Empty)
