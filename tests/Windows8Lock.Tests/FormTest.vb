@@ -79,6 +79,7 @@ Public MustInherit Class FormTest
         Assert.True(CBool(processCmdKey.Invoke(target, {key, keys})))
     End Sub
 
+    ''' <summary>A left-button press, for the mouse events.</summary>
     Protected Shared ReadOnly Property Press As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
 
     ''' <summary>Tells pictures apart by colour: each placeholder image has its own.</summary>
