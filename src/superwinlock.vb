@@ -173,6 +173,7 @@ Public Class SuperWinLock
             If Me.Location.Y <= ScreenSize - (ScreenSize * 2) Then
 
                 logIn.topmostTimer.Start()
+                TopMostTimer.Stop()
 
                 UP.Stop()
 

@@ -10,6 +10,9 @@ Public Class SignInTests
                        Assert.True(Pump(Function() Not lock.UP.Enabled))
                        Dim login = Forms.logIn
                        Assert.True(login.Visible)
+                       login.lgtxt.TextBox1.Focus()
+                       Pump(Function() False, 0.5)
+                       Assert.True(login.lgtxt.TextBox1.Focused)
 
                        login.lgtxt.TextBox1.Text = "wrong"
                        Raise(login.lgtxt.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
