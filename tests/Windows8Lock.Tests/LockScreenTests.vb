@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Net.NetworkInformation
 Imports System.Reflection
 Imports Microsoft.Win32
 
@@ -17,7 +16,7 @@ Public Class LockScreenTests
                        Assert.Equal(Screen.PrimaryScreen.WorkingArea.Width, lock.Width)
                        Assert.Contains(lock.Label1.Text, {before, DateTime.Now.ToString("H:mm")})
                        Assert.Equal(DateTime.Today.ToLongDateString(), lock.Label2.Text)
-                       Dim network = If(NetworkInterface.GetIsNetworkAvailable(), Resources.wifi_yes, Resources.wifi_no)
+                       Dim network = If(Global.Windows8Lock.My.MyProject.Computer.Network.IsAvailable, Resources.wifi_yes, Resources.wifi_no)
                        Assert.Equal(ColourOf(network), ColourOf(lock.pic_connection.Image))
                        Assert.Equal(ColourOf(Resources.LOCK), ColourOf(lock.BackgroundImage))
                    End Sub)
