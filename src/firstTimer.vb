@@ -10,7 +10,7 @@ Public Class firstTimer
             lbl_succes_failure.ForeColor = Color.Red
             lbl_succes_failure.Visible = True
         Else
-            My.Settings.password = txt_password.Text
+            My.Settings.password = loginText.Hash(txt_password.Text)
             My.Settings.Save()
             SuperWinLock.TopMostTimer.Start()
             Me.Close()

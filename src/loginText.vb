@@ -2,7 +2,8 @@ Public Class loginText
     Public right_false As Integer = 0
 
     Public Sub passwordSubmit()
-        If My.Settings.password = TextBox1.Text Then
+        If Matches(TextBox1.Text, My.Settings.password) Then
+            My.Settings.password = Hash(TextBox1.Text)
             right_false = 1
         Else
             TextBox1.Text = Nothing
@@ -11,6 +12,27 @@ Public Class loginText
         End If
     End Sub
 
+    ''' <summary>
+    ''' The stored form of a password: "PBKDF2:", the salt, ":" and the PBKDF2-SHA256 hash, in Base64.
+    ''' </summary>
+    Public Shared Function Hash(password As String, Optional salt As Byte() = Nothing) As String
+        If salt Is Nothing Then
+            salt = New Byte(15) {}
+            Security.Cryptography.RandomNumberGenerator.Create().GetBytes(salt)
+        End If
+        Using derive As New Security.Cryptography.Rfc2898DeriveBytes(password, salt, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return "PBKDF2:" & Convert.ToBase64String(salt) & ":" & Convert.ToBase64String(derive.GetBytes(32))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Whether text is the stored password. One saved before passwords were hashed is plain text,
+    ''' and passwordSubmit stores it hashed once it matches.
+    ''' </summary>
+    Public Shared Function Matches(text As String, stored As String) As Boolean
+        If Not stored.StartsWith("PBKDF2:") Then Return text = stored
+        Return Hash(text, Convert.FromBase64String(stored.Split(":"c)(1))) = stored
+    End Function
 
     Private Sub PictureBox1_Click() Handles PictureBox1.Click
         passwordSubmit()

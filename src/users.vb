@@ -26,8 +26,8 @@ Public Class users
             End If
 
             If correct = 2 Then
-                If txt_old.Text = My.Settings.password Then
-                    My.Settings.password = txt_new.Text
+                If loginText.Matches(txt_old.Text, My.Settings.password) Then
+                    My.Settings.password = loginText.Hash(txt_new.Text)
                     My.Settings.Save()
                     lbl_succes_failure.Text = "Success"
                     lbl_succes_failure.ForeColor = Color.Green

@@ -74,7 +74,11 @@ Public Class LockScreenTests
                        Assert.True(lock.TopMostTimer.Enabled)
                        Settings.Reload()
                        Assert.Equal("1", Settings.times)
-                       Assert.Equal("secret", Settings.password)
+                       Assert.NotEqual("secret", Settings.password)
+                       Dim login = Forms.logIn
+                       login.lgtxt.TextBox1.Text = "secret"
+                       login.lgtxt.passwordSubmit()
+                       Assert.Equal(1, login.lgtxt.right_false)
                    End Sub)
     End Sub
 

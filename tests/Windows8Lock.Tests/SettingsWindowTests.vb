@@ -75,7 +75,8 @@ Public Class SettingsWindowTests
                        Raise(page.OpenFileDialog, "OnFileOk", New CancelEventArgs())
                        Assert.Equal(ColourOf(New Bitmap(picture)), ColourOf(page.PictureBox1.Image))
                        Settings.Reload()
-                       Assert.Equal("new", Settings.password)
+                       Assert.NotEqual("new", Settings.password)
+                       Assert.True(loginText.Matches("new", Settings.password))
                        Assert.Equal(picture, Settings.user)
 
                        page.btn_default.PerformClick()

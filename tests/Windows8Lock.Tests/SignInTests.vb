@@ -23,6 +23,7 @@ Public Class SignInTests
                        login.lgtxt.TextBox1.Text = "secret"
                        Raise(login.lgtxt.PictureBox1, "OnClick", EventArgs.Empty)
                        Assert.True(Pump(Function() login.IsDisposed))
+                       Assert.NotEqual("secret", Settings.password)
                    End Sub)
     End Sub
 
