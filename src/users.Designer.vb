@@ -197,6 +197,7 @@ Partial Class users
         Me.txt_old.Name = "txt_old"
         Me.txt_old.Size = New System.Drawing.Size(383, 27)
         Me.txt_old.TabIndex = 29
+        Me.txt_old.UseSystemPasswordChar = True
         Me.txt_old.Visible = False
         '
         'lbl_new

@@ -64,6 +64,7 @@ Public Class SettingsWindowTests
                        Dim page = UsersPage()
                        page.btn_change_save.PerformClick()
                        Assert.True(page.txt_new.Visible And page.txt_old.Visible)
+                       Assert.True(page.txt_old.UseSystemPasswordChar)
                        Assert.Equal("Save", page.btn_change_save.Text)
                        page.txt_old.Text = "old"
                        page.txt_new.Text = "new"
