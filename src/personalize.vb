@@ -1,11 +1,11 @@
 ''' <summary>
 ''' Personalize page of Settings: chooses the lock screen background that SuperWinLock reads from
-''' My.Settings.Back ("" is the built-in image).
+''' My.Settings.Back ("", or a file that is gone, is the built-in image).
 ''' </summary>
 Public Class personalize
 
     Private Sub personalize_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If My.Settings.Back = "" Then
+        If My.Settings.Back = "" OrElse Not IO.File.Exists(My.Settings.Back) Then
             PictureBox1.Image = My.Resources.LOCK
         Else
             PictureBox1.Image = Image.FromFile(My.Settings.Back)

@@ -105,8 +105,9 @@ Public Class SuperWinLock
 
         End If
 
-        ' An empty Back setting means the built-in image; otherwise it is read as a file path.
-        If My.Settings.Back = "" Then
+        ' An empty Back setting, or one whose file is gone, means the built-in image; otherwise it is
+        ' read as a file path.
+        If My.Settings.Back = "" OrElse Not IO.File.Exists(My.Settings.Back) Then
 
             Me.BackgroundImage = My.Resources.LOCK
 

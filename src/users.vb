@@ -55,7 +55,7 @@ Public Class users
     End Sub
 
     Private Sub users_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If My.Settings.user = Nothing Then
+        If My.Settings.user = Nothing OrElse Not IO.File.Exists(My.Settings.user) Then
             PictureBox1.Image = My.Resources.User_Profile
         Else
             PictureBox1.BackColor = Color.Transparent

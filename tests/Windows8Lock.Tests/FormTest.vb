@@ -99,6 +99,11 @@ Public MustInherit Class FormTest
         Return file
     End Function
 
+    ''' <summary>A picture path whose file is gone, as when a chosen picture was moved or deleted.</summary>
+    Protected Shared Function GonePicture() As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+    End Function
+
     ''' <summary>Shows the lock screen as the program starts it and waits for its fade-in to end.</summary>
     Protected Shared Function StartLockScreen() As SuperWinLock
         Dim lock = Forms.SuperWinLock

@@ -27,6 +27,9 @@ Public Class LockScreenTests
         OnUiThread(Sub()
                        Settings.Back = TempPicture(Color.Orange)
                        Assert.Equal(ColourOf(New Bitmap(Settings.Back)), ColourOf(StartLockScreen().BackgroundImage))
+                       StartLockScreen().Dispose()
+                       Settings.Back = GonePicture()
+                       Assert.Equal(ColourOf(Resources.LOCK), ColourOf(StartLockScreen().BackgroundImage))
                    End Sub)
     End Sub
 

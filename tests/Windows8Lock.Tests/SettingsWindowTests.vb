@@ -61,7 +61,9 @@ Public Class SettingsWindowTests
     Public Sub UsersPageChangesThePasswordAndTheAccountPicture()
         OnUiThread(Sub()
                        Settings.password = "old"
+                       Settings.user = GonePicture()
                        Dim page = UsersPage()
+                       Assert.Equal(ColourOf(Resources.User_Profile), ColourOf(page.PictureBox1.Image))
                        page.btn_change_save.PerformClick()
                        Assert.True(page.txt_new.Visible And page.txt_old.Visible)
                        Assert.True(page.txt_old.UseSystemPasswordChar)
@@ -152,6 +154,11 @@ Public Class SettingsWindowTests
                        Assert.Equal(ColourOf(Resources.LOCK), ColourOf(lock.BackgroundImage))
                        Settings.Reload()
                        Assert.Equal("", Settings.Back)
+
+                       Settings.Back = GonePicture()
+                       s.Dispose()
+                       Forms.Settings.Show()
+                       Assert.Equal(ColourOf(Resources.LOCK), ColourOf(Forms.Settings.Personalize1.PictureBox1.Image))
                    End Sub)
     End Sub
 End Class
