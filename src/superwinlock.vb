@@ -83,6 +83,14 @@ Public Class SuperWinLock
 
                 PictureBox1.Image = My.Resources.Resources.Battery_20
 
+            Case BatteryChargeStatus.Charging 'Medium charging
+
+                PictureBox1.Image = My.Resources.Resources.Battery
+
+            Case 0 'Medium: neither High, Low nor Critical
+
+                PictureBox1.Image = My.Resources.Resources.Battery_50
+
         End Select
 
     End Sub

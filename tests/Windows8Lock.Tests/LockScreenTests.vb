@@ -48,7 +48,8 @@ Public Class LockScreenTests
             OnUiThread(Sub()
                            Dim lock = StartLockScreen()
                            For Each state In {("90", "Charging", Resources.Battery), ("90", "Discharging", Resources.Battery_100),
-                                              ("20", "Discharging", Resources.Battery_30), ("3", "Discharging", Resources.Battery_20)}
+                                              ("20", "Discharging", Resources.Battery_30), ("3", "Discharging", Resources.Battery_20),
+                                              ("50", "Charging", Resources.Battery), ("50", "Discharging", Resources.Battery_50)}
                                charge(state.Item1, state.Item2)
                                Assert.True(Pump(Function() ColourOf(lock.PictureBox1.Image) = ColourOf(state.Item3)), state.ToString())
                            Next
