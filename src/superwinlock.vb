@@ -280,6 +280,8 @@ Public Class SuperWinLock
 
             End If
 
+        Else
+            inactivity = 0
         End If
 
         'Update user screen activity

@@ -143,6 +143,15 @@ Public Class LockScreenTests
                        lock.Location = New Point(0, -500)
                        Assert.True(Pump(Function() lock.Location.Y = 0))
                        Assert.True(lock.TopMostTimer.Enabled)
+
+                       ' Moving the mouse between two still seconds starts the count again.
+                       lock.Timer1.Stop()
+                       lock.Location = New Point(0, -500)
+                       For Each x In {600, 600, 700, 700}
+                           Cursor.Position = New Point(x, 400)
+                           Raise(lock.Timer1, "OnTick", EventArgs.Empty)
+                       Next
+                       Assert.Equal(-500, lock.Location.Y)
                    End Sub)
     End Sub
 
