@@ -48,7 +48,9 @@ Public Class users
     End Sub
 
     Private Sub OpenFileDialog_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog.FileOk
+        Dim old As Image = PictureBox1.Image
         PictureBox1.Image = Image.FromFile(OpenFileDialog.FileName)
+        If old IsNot Nothing Then old.Dispose()
         PictureBox1.BackColor = Color.Transparent
         My.Settings.user = OpenFileDialog.FileName
         My.Settings.Save()
