@@ -1,9 +1,10 @@
 Public Class loginText
     Public right_false As Integer = 0
+    Private Const HashedPrefix As String = "PBKDF2:"
 
     Public Sub passwordSubmit()
         If Matches(TextBox1.Text, My.Settings.password) Then
-            My.Settings.password = Hash(TextBox1.Text)
+            If Not My.Settings.password.StartsWith(HashedPrefix) Then My.Settings.password = Hash(TextBox1.Text)
             right_false = 1
         Else
             TextBox1.Text = Nothing
@@ -21,7 +22,7 @@ Public Class loginText
             Security.Cryptography.RandomNumberGenerator.Create().GetBytes(salt)
         End If
         Using derive As New Security.Cryptography.Rfc2898DeriveBytes(password, salt, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
-            Return "PBKDF2:" & Convert.ToBase64String(salt) & ":" & Convert.ToBase64String(derive.GetBytes(32))
+            Return HashedPrefix & Convert.ToBase64String(salt) & ":" & Convert.ToBase64String(derive.GetBytes(32))
         End Using
     End Function
 
@@ -30,7 +31,7 @@ Public Class loginText
     ''' and passwordSubmit stores it hashed once it matches.
     ''' </summary>
     Public Shared Function Matches(text As String, stored As String) As Boolean
-        If Not stored.StartsWith("PBKDF2:") Then Return text = stored
+        If Not stored.StartsWith(HashedPrefix) Then Return text = stored
         Return Hash(text, Convert.FromBase64String(stored.Split(":"c)(1))) = stored
     End Function
 
