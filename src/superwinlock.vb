@@ -231,8 +231,6 @@ Public Class SuperWinLock
     End Sub
 
     Private Sub Down_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Down.Tick
-        Dim ScreenNow As Integer = My.Computer.Screen.WorkingArea.Height
-
         Me.Location = New Point(0, Me.Location.Y - 30)
 
         If Me.Location.Y = 0 Then
