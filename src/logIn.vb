@@ -9,7 +9,7 @@ Public Class logIn
         ' Horizontal positions are computed from the screen width, not from the form. For example,
         ' on a 1920-pixel-wide screen the 200-pixel picture lands at x = 960 - 66 - 200 = 694.
         img_user.Location = New System.Drawing.Point(My.Computer.Screen.Bounds.Width / 2 - 66 - img_user.Width, 179)
-        lbl_username.Text = System.Environment.UserName.ToString()
+        lbl_username.Text = System.Environment.UserName
         lbl_username.Location = New System.Drawing.Point(My.Computer.Screen.Bounds.Width / 2 - 55, lbl_username.Location.Y)
         lbl_locked.Location = New System.Drawing.Point(My.Computer.Screen.Bounds.Width / 2 - 51, lbl_locked.Location.Y)
         lgtxt.Location = New System.Drawing.Point(My.Computer.Screen.Bounds.Width / 2 - 48, lgtxt.Location.Y)

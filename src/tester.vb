@@ -6,6 +6,6 @@ Public Class tester
 
     Private Sub tester_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Menu width is half the primary screen minus 83; 1920 wide gives 877.
-        Panel1.Width = CInt(My.Computer.Screen.Bounds.Width / 2 - 83)
+        Panel1.Width = My.Computer.Screen.Bounds.Width / 2 - 83
     End Sub
 End Class
